@@ -329,17 +329,17 @@ Public Class 第三種郵便を計算
     Private Sub 透過処理30ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 透過処理30ToolStripMenuItem.Click
         ' Opacity runs from 0.0 (invisible) to 1.0 (solid). At 0.3 the window is 30% opaque, the
         ' strongest transparency offered (強).
-        opacity = 0.3
+        Opacity = 0.3
     End Sub
 
     Private Sub 透過処理60ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 透過処理60ToolStripMenuItem.Click
         ' At 0.6 the window is 60% opaque, the lighter setting (弱).
-        opacity = 0.6
+        Opacity = 0.6
     End Sub
 
     Private Sub 透過処理をしないNToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 透過処理をしないNToolStripMenuItem.Click
         ' 1.0 makes the window fully opaque again, undoing either transparency setting.
-        opacity = 1.0
+        Opacity = 1.0
     End Sub
 
 End Class
